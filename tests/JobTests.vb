@@ -89,13 +89,20 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Contract_EachActionIsItsRequestWrapper()
+    Public Sub Contract_EachActionIsItsRequestWrapperInTheServiceNamespace()
+        Dim serviceNamespace = GetType(ServiceSoap).GetCustomAttributes(GetType(ServiceContractAttribute), False).Cast(Of ServiceContractAttribute)().Single().Namespace
         For Each operation As Reflection.MethodInfo In GetType(ServiceSoap).GetMethods()
             Dim wrapper = operation.GetParameters()(0).ParameterType.GetCustomAttributes(GetType(MessageContractAttribute), False).Cast(Of MessageContractAttribute)().Single()
             Dim contract = operation.GetCustomAttributes(GetType(OperationContractAttribute), False).Cast(Of OperationContractAttribute)().Single()
             Assert.Equal(wrapper.WrapperName, operation.Name)
             Assert.Equal(wrapper.WrapperNamespace & wrapper.WrapperName, contract.Action)
             Assert.Equal(operation.Name & "Response", operation.ReturnType.Name)
+            For Each message As Type In {operation.GetParameters()(0).ParameterType, operation.ReturnType}
+                Assert.Equal(serviceNamespace, message.GetCustomAttributes(GetType(MessageContractAttribute), False).Cast(Of MessageContractAttribute)().Single().WrapperNamespace)
+                For Each member As Reflection.FieldInfo In message.GetFields()
+                    Assert.Equal(serviceNamespace, member.GetCustomAttributes(GetType(MessageContractMemberAttribute), False).Cast(Of MessageContractMemberAttribute)().Single().Namespace)
+                Next
+            Next
         Next
     End Sub
 

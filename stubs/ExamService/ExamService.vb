@@ -1,6 +1,7 @@
 ' Plain stand-in for the exam web service, a server that can't be had here. It answers every
-' operation of ServiceSoap with the project's own response contract: it keeps the last value
-' received under each request member's name and hands it back in later responses under that name.
+' operation of ServiceSoap in the service's one namespace, faulting an action outside it, with the
+' project's own response contract: it keeps the last value received under each request member's
+' name and hands it back in later responses under that name.
 ' Start: mono ExamService.exe http://127.0.0.1:PORT/
 Namespace ExamService
 
@@ -14,10 +15,12 @@ End Interface
 Public Class ExamService
     Implements IExamService
 
+    Private Const ServiceNamespace As String = "http://www.ixnotro.it/"
     Private ReadOnly kept As New Dictionary(Of String, Object)
 
     Public Function Answer(ByVal request As Message) As Message Implements IExamService.Answer
         Dim action As String = request.Headers.Action
+        If Not action.StartsWith(ServiceNamespace) Then Throw New FaultException("No operation for action " & action)
         Dim operation As String = action.Substring(action.LastIndexOf("/"c) + 1)
         Dim contracts As Reflection.Assembly = GetType(EsameOnline.ServiceReference.ServiceSoap).Assembly
         Dim requestType As Type = contracts.GetType("EsameOnline.ServiceReference." & operation & "Request", True)

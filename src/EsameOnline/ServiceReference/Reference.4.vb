@@ -7,7 +7,7 @@ Namespace EsameOnline.ServiceReference
     ''' these members, and EditorBrowsable Advanced hides them from default IntelliSense lists.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetServerTime", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetServerTime", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetServerTimeRequest
@@ -16,7 +16,7 @@ Namespace EsameOnline.ServiceReference
         ''' myHeader is sent in the SOAP header, outside the body wrapper, and so takes no Order.
         ''' This request has no body members, so its wrapper element is sent empty.
         ''' </summary>
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
         ''' <summary>
@@ -34,7 +34,7 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetServerTimeResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetServerTimeResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetServerTimeResponse
@@ -44,7 +44,7 @@ Namespace EsameOnline.ServiceReference
         ''' inserting a member between existing ones, changes the sequence that is written and
         ''' expected.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetServerTimeResult As Date
         
         Public Sub New()
@@ -62,32 +62,32 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="HeartBeat_AttesaInizioProva", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="HeartBeat_AttesaInizioProva", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class HeartBeat_AttesaInizioProvaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ClientToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public StartRemainingTime As String
         
         ''' <summary>
         ''' With IsNullable set to true, Nothing is written as an element marked nil rather than
         ''' left out. The service therefore gets three distinct states: True, False, and no value.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public StartEsame As Global.System.Nullable(Of Boolean)
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=4)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=4)>  _
         Public retCommandID As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=5)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=5)>  _
         Public retCommandName As String
         
         Public Sub New()
@@ -111,29 +111,29 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="HeartBeat_AttesaInizioProvaResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="HeartBeat_AttesaInizioProvaResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class HeartBeat_AttesaInizioProvaResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public HeartBeat_AttesaInizioProvaResult As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public StartRemainingTime As String
         
         ''' <summary>
         ''' Like the request member, the reply StartEsame may arrive as nil. Test HasValue before
         ''' treating it as True or False.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public StartEsame As Global.System.Nullable(Of Boolean)
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3)>  _
         Public retCommandID As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=4)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=4)>  _
         Public retCommandName As String
         
         Public Sub New()
@@ -155,7 +155,7 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetValoreImpostazione", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetValoreImpostazione", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetValoreImpostazioneRequest
@@ -164,16 +164,16 @@ Namespace EsameOnline.ServiceReference
         ''' myHeader goes in the SOAP header, while wsToken, NomeChiave and ValoreChiave travel in
         ''' the body in the order given.
         ''' </summary>
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public NomeChiave As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public ValoreChiave As String
         
         Public Sub New()
@@ -190,19 +190,19 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetValoreImpostazioneResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetValoreImpostazioneResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetValoreImpostazioneResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetValoreImpostazioneResult As Integer
         
         ''' <summary>
         ''' ValoreChiave comes back in the reply as well as going out in the request. The request
         ''' copy is not updated by the call.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ValoreChiave As String
         
         Public Sub New()
@@ -217,7 +217,7 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="LoginAccettazione", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="LoginAccettazione", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class LoginAccettazioneRequest
@@ -226,13 +226,13 @@ Namespace EsameOnline.ServiceReference
         ''' A String member left as Nothing is omitted from the message. This differs from the
         ''' Nullable members marked IsNullable, which are sent as nil.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public Username As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public Password As String
         
         ''' <summary>
@@ -241,13 +241,13 @@ Namespace EsameOnline.ServiceReference
         ''' limit on the binding applies to this larger length, not to the byte count of the image.
         ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary"),  _
-         System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3)>  _
+         System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3)>  _
         Public FotoCandidato() As Byte
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=4)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=4)>  _
         Public ClientToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=5)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=5)>  _
         Public NominativoCandidato As String
         
         Public Sub New()
@@ -272,15 +272,15 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="LoginAccettazioneResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="LoginAccettazioneResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class LoginAccettazioneResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public LoginAccettazioneResult As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public NominativoCandidato As String
         
         Public Sub New()
@@ -295,18 +295,18 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetRisposta", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetRisposta", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetRispostaRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public NumQuestionario As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public NumDomanda As Integer
         
         ''' <summary>
@@ -314,11 +314,11 @@ Namespace EsameOnline.ServiceReference
         ''' kept apart from an answer of 0 or False. NumQuestionario and NumDomanda above are plain
         ''' Integer values, so they are always sent, as 0 if never set.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public Risposta As Global.System.Nullable(Of Integer)
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=4),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=4),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public TipoRisposta As Global.System.Nullable(Of Boolean)
         
@@ -337,23 +337,23 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetRispostaResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetRispostaResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetRispostaResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetRispostaResult As Integer
         
         ''' <summary>
         ''' The reply carries its own Risposta and TipoRisposta, which can also be nil. Check
         ''' HasValue before reading Value, or an InvalidOperationException is thrown.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public Risposta As Global.System.Nullable(Of Integer)
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2),  _
          System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
         Public TipoRisposta As Global.System.Nullable(Of Boolean)
         
@@ -370,35 +370,35 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoCandidati", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoCandidati", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetElencoCandidatiRequest
         
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public IpClientCommissione As String
         
         ''' <summary>
         ''' SoloAccettati is a plain Boolean, so it is always sent, and leaving it unset sends
         ''' False. NumeroCandidati behaves the same way, sending 0.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public SoloAccettati As Boolean
         
         ''' <summary>
         ''' ElencoCandidati and NumeroCandidati exist in both the request and the reply. The values
         ''' to use after the call are the ones in GetElencoCandidatiResponse.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3)>  _
         Public ElencoCandidati As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=4)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=4)>  _
         Public NumeroCandidati As Integer
         
         Public Sub New()
@@ -421,7 +421,7 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoCandidatiResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoCandidatiResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetElencoCandidatiResponse
@@ -430,13 +430,13 @@ Namespace EsameOnline.ServiceReference
         ''' A plain Integer result reads as 0 when the reply lacks the element. A 0 here cannot be
         ''' told apart from a 0 the service actually sent.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetElencoCandidatiResult As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ElencoCandidati As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public NumeroCandidati As Integer
         
         Public Sub New()
@@ -452,25 +452,25 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetFotoCandidato", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetFotoCandidato", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetFotoCandidatoRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public IpClientCommissione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public Codicefiscale As String
         
         ''' <summary>
         ''' Foto is part of the request here too. If it is left as Nothing, the element is simply
         ''' omitted, and the photo expected in return arrives in GetFotoCandidatoResponse.Foto.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3),  _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>  _
         Public Foto() As Byte
         
@@ -488,15 +488,15 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetFotoCandidatoResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetFotoCandidatoResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetFotoCandidatoResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetFotoCandidatoResult As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public Codicefiscale As String
         
         ''' <summary>
@@ -504,7 +504,7 @@ Namespace EsameOnline.ServiceReference
         ''' the image: 60,000 bytes of photo take 80,000 characters.
         ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary"),  _
-         System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+         System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public Foto() As Byte
         
         Public Sub New()
@@ -520,7 +520,7 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetUltimaFotoCandidato", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetUltimaFotoCandidato", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetUltimaFotoCandidatoRequest
@@ -529,26 +529,26 @@ Namespace EsameOnline.ServiceReference
         ''' This request carries myHeader in the SOAP header, and its body holds both wsToken and
         ''' token as separate elements, in the order set below.
         ''' </summary>
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public IpClientCommissione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public token As String
         
         <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary"),  _
-         System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3)>  _
+         System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3)>  _
         Public Foto() As Byte
         
         ''' <summary>
         ''' fotoBloccata is a plain Boolean, so it is always sent and is False unless set.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=4)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=4)>  _
         Public fotoBloccata As Boolean
         
         Public Sub New()
@@ -567,12 +567,12 @@ Namespace EsameOnline.ServiceReference
     End Class
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetUltimaFotoCandidatoResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetUltimaFotoCandidatoResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Class GetUltimaFotoCandidatoResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetUltimaFotoCandidatoResult As Integer
         
         ''' <summary>
@@ -580,14 +580,14 @@ Namespace EsameOnline.ServiceReference
         ''' reading its length.
         ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary"),  _
-         System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+         System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public Foto() As Byte
         
         ''' <summary>
         ''' fotoBloccata in the reply is False both when the service sends False and when the
         ''' element is missing.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public fotoBloccata As Boolean
         
         Public Sub New()

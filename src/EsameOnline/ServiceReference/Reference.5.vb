@@ -3,7 +3,7 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetNumeroDataSessione", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetNumeroDataSessione", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetNumeroDataSessioneRequest
         
         ''' <summary>
@@ -11,7 +11,7 @@ Namespace EsameOnline.ServiceReference
         ''' and the other body values. Regenerating the service reference rewrites this file, so
         ''' additions belong in a separate Partial Class part with the same name.
         ''' </summary>
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
         ''' <summary>
@@ -19,7 +19,7 @@ Namespace EsameOnline.ServiceReference
         ''' sequence 0, 1, 2 must match what the server expects, so reordering or renumbering these
         ''' members changes the message even when every name stays the same.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
         ''' <summary>
@@ -27,10 +27,10 @@ Namespace EsameOnline.ServiceReference
         ''' names in GetNumeroDataSessioneResponse. The two objects are separate, so the values
         ''' filled in by the call are the response's.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public NumeroSessione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public DataOraSessione As String
         
         Public Sub New()
@@ -53,20 +53,20 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetNumeroDataSessioneResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetNumeroDataSessioneResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetNumeroDataSessioneResponse
         
         ''' <summary>
         ''' Integer cannot be Nothing, so an unset result reads as 0. A result of 0 cannot be told
         ''' apart from one that was never filled in.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetNumeroDataSessioneResult As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public NumeroSessione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public DataOraSessione As String
         
         ''' <summary>
@@ -88,28 +88,28 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetPunteggioCandidati", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetPunteggioCandidati", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetPunteggioCandidatiRequest
         
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public IpClientCommissione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public ElencoCandidati As String
         
         ''' <summary>
         ''' Both counts are Integer, so when left unset they carry 0 rather than no value.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3)>  _
         Public NumeroCandidatiPromossi As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=4)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=4)>  _
         Public NumeroCandidatiBocciati As Integer
         
         Public Sub New()
@@ -130,23 +130,23 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetPunteggioCandidatiResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetPunteggioCandidatiResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetPunteggioCandidatiResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetPunteggioCandidatiResult As Integer
         
         ''' <summary>
         ''' ElencoCandidati and both counts are returned here as values separate from those in the
         ''' request. After the call, read them from this object.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ElencoCandidati As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public NumeroCandidatiPromossi As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3)>  _
         Public NumeroCandidatiBocciati As Integer
         
         Public Sub New()
@@ -168,26 +168,26 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetCandidatoPunteggio", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetCandidatoPunteggio", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetCandidatoPunteggioRequest
         
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public IpClientCommissione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public ElencoCandidati As String
         
         ''' <summary>
         ''' TokenCandidato appears in both the request and the response of GetCandidatoPunteggio.
         ''' The response carries the values as returned by the call.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3)>  _
         Public TokenCandidato As String
         
         Public Sub New()
@@ -207,16 +207,16 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetCandidatoPunteggioResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetCandidatoPunteggioResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetCandidatoPunteggioResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetCandidatoPunteggioResult As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ElencoCandidati As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public TokenCandidato As String
         
         Public Sub New()
@@ -234,17 +234,17 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SendFotoCandidato", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SendFotoCandidato", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class SendFotoCandidatoRequest
         
         ''' <summary>
         ''' These photo requests have no myHeader member, unlike the session, score and listing
         ''' requests, so no myHeader SOAP header is written for them.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ClientToken As String
         
         ''' <summary>
@@ -252,7 +252,7 @@ Namespace EsameOnline.ServiceReference
         ''' 300,000-byte photo becomes 400,000 characters, and the binding's received-message size
         ''' limit has to cover that encoded size plus the envelope, not the raw array length.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2), _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2), _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>
         Public Foto() As Byte
         
@@ -273,14 +273,14 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SendFotoCandidatoResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SendFotoCandidatoResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class SendFotoCandidatoResponse
         
         ''' <summary>
         ''' The whole reply body is this single Integer. A value of 0 also results when the element
         ''' is left unset.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public SendFotoCandidatoResult As Integer
         
         Public Sub New()
@@ -296,7 +296,7 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SendFotoExternalCandidato", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SendFotoExternalCandidato", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class SendFotoExternalCandidatoRequest
         
         ''' <summary>
@@ -304,13 +304,13 @@ Namespace EsameOnline.ServiceReference
         ''' differs, so changing WrapperName is what would make the two indistinguishable in the
         ''' body.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ClientToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2), _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2), _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>
         Public Foto() As Byte
         
@@ -330,10 +330,10 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SendFotoExternalCandidatoResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SendFotoExternalCandidatoResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class SendFotoExternalCandidatoResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public SendFotoExternalCandidatoResult As Integer
         
         Public Sub New()
@@ -349,13 +349,13 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SendAudioCandidato", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SendAudioCandidato", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class SendAudioCandidatoRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ClientToken As String
         
         ''' <summary>
@@ -363,7 +363,7 @@ Namespace EsameOnline.ServiceReference
         ''' their combined encoded size counts against the message limit. At base64's 4/3 growth, a
         ''' 3,000,000-byte recording alone becomes 4,000,000 characters.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2), _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2), _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>
         Public Audio() As Byte
         
@@ -372,14 +372,14 @@ Namespace EsameOnline.ServiceReference
         ''' element after Audio.
         ''' </summary>
         <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary"), _
-            System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3)>
+            System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3)>
         Public bImageWave() As Byte
 
         ''' <summary>
         ''' Order:=4 makes this the last body element. A new member needs a higher Order, or the
         ''' elements after it shift position in the serialized body.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=4)>
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=4)>
         Public waveValues As String
 
         Public Sub New()
@@ -401,10 +401,10 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SendAudioCandidatoResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SendAudioCandidatoResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class SendAudioCandidatoResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public SendAudioCandidatoResult As Integer
         
         Public Sub New()
@@ -420,30 +420,30 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoAudioCandidato", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoAudioCandidato", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetElencoAudioCandidatoRequest
         
         ''' <summary>
         ''' The listing requests send myHeader as a SOAP header, along with wsToken,
         ''' IpClientCommissione and ClientToken in that body order.
         ''' </summary>
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public IpClientCommissione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public ClientToken As String
         
         ''' <summary>
         ''' xmlElencoAudio is carried in the request as well as the response, base64-encoded like
         ''' the other byte arrays. The constructor keeps the caller's array reference.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3), _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3), _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>
         Public xmlElencoAudio() As Byte
         
@@ -464,17 +464,17 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoAudioCandidatoResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoAudioCandidatoResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetElencoAudioCandidatoResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetElencoAudioCandidatoResult As Integer
         
         ''' <summary>
         ''' The listing comes back as a byte array, decoded from base64 on receipt. Its content is
         ''' not parsed by this class.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1), _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1), _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>
         Public xmlElencoAudio() As Byte
         
@@ -492,26 +492,26 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoFotoCandidato", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoFotoCandidato", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetElencoFotoCandidatoRequest
         
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public IpClientCommissione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public ClientToken As String
         
         ''' <summary>
         ''' xmlElencoFoto follows the same request-and-response pattern as xmlElencoAudio, at
         ''' Order:=3 in the request and Order:=1 in the response.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3), _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3), _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>
         Public xmlElencoFoto() As Byte
         
@@ -532,13 +532,13 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoFotoCandidatoResponse", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoFotoCandidatoResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetElencoFotoCandidatoResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public GetElencoFotoCandidatoResult As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1), _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1), _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>
         Public xmlElencoFoto() As Byte
         
@@ -556,26 +556,26 @@ Namespace EsameOnline.ServiceReference
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoLogCandidato", WrapperNamespace:="http://www.examservice.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetElencoLogCandidato", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Partial Public Class GetElencoLogCandidatoRequest
         
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.examservice.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As EsameOnline.ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public IpClientCommissione As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public ClientToken As String
         
         ''' <summary>
         ''' xmlElencoLog sits at Order:=3 after ClientToken. Inserting a member before it changes
         ''' the element sequence in the body.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.examservice.example/", Order:=3), _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3), _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>
         Public xmlElencoLog() As Byte
         

@@ -6,25 +6,25 @@ Namespace EsameOnline.ServiceReference
     
     ''' <summary>
     ''' Wrapped contract: the body members sit inside a VerificaPrenotazioneResponse element in the
-    ''' provider namespace. Field names become element names, so renaming a field or changing an
+    ''' service namespace. Field names become element names, so renaming a field or changing an
     ''' Order value stops the reply from matching the service's XML.
     ''' </summary>
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="VerificaPrenotazioneResponse", WrapperNamespace:="http://www.exam-provider.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="VerificaPrenotazioneResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Public Class VerificaPrenotazioneResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public VerificaPrenotazioneResult As Integer
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public Numero_Sessione As String
         
         ''' <summary>
         ''' The date stays plain text; nothing here parses or checks it.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public Data_Sessione As String
         
         Public Sub New()
@@ -46,24 +46,24 @@ Namespace EsameOnline.ServiceReference
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SetValoreImpostazione", WrapperNamespace:="http://www.exam-provider.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SetValoreImpostazione", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Public Class SetValoreImpostazioneRequest
         
         ''' <summary>
         ''' Travels in the SOAP header, not inside the SetValoreImpostazione wrapper, so it takes no
         ''' Order and does not affect the body element sequence.
         ''' </summary>
-        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.exam-provider.example/")>  _
+        <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://www.ixnotro.it/")>  _
         Public myHeader As ServiceReference.myHeader
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
         ''' <summary>
         ''' The enum is written by member name, so the member names of enStatoSessioni must match
         ''' the ones the service expects.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ValoreImpostazione As ServiceReference.enStatoSessioni
         
         Public Sub New()
@@ -81,10 +81,10 @@ Namespace EsameOnline.ServiceReference
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SetValoreImpostazioneResponse", WrapperNamespace:="http://www.exam-provider.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SetValoreImpostazioneResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Public Class SetValoreImpostazioneResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public SetValoreImpostazioneResult As Integer
         
         Public Sub New()
@@ -103,23 +103,23 @@ Namespace EsameOnline.ServiceReference
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SendLogClient", WrapperNamespace:="http://www.exam-provider.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SendLogClient", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Public Class SendLogClientRequest
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public wsToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=1)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=1)>  _
         Public ClientToken As String
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=2)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=2)>  _
         Public TipoLog As String
         
         ''' <summary>
         ''' Sent as base64 text, so the encoded size is about four thirds of the array. For example,
         ''' a 3000-byte log becomes 4000 characters. Order 3 keeps it after TipoLog in the body.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=3),  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=3),  _
          System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>  _
         Public LogClient() As Byte
         
@@ -143,10 +143,10 @@ Namespace EsameOnline.ServiceReference
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="SendLogClientResponse", WrapperNamespace:="http://www.exam-provider.example/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SendLogClientResponse", WrapperNamespace:="http://www.ixnotro.it/", IsWrapped:=true)>  _
     Public Class SendLogClientResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.exam-provider.example/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://www.ixnotro.it/", Order:=0)>  _
         Public SendLogClientResult As Integer
         
         Public Sub New()

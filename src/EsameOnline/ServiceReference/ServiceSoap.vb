@@ -6,7 +6,7 @@ Namespace EsameOnline.ServiceReference
     Public Interface ServiceSoap
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/LoginAccettazione", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/LoginAccettazione", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function LoginAccettazione(ByVal request As LoginAccettazioneRequest) As LoginAccettazioneResponse
         
@@ -31,12 +31,12 @@ Namespace EsameOnline.ServiceReference
         Function GetTimeFotoAccettazioneCandidatoExternal(ByVal request As GetTimeFotoAccettazioneCandidatoExternalRequest) As GetTimeFotoAccettazioneCandidatoExternalResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetServerTime", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetServerTime", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetServerTime(ByVal request As GetServerTimeRequest) As GetServerTimeResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/HeartBeat_AttesaInizioProva", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/HeartBeat_AttesaInizioProva", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function HeartBeat_AttesaInizioProva(ByVal request As HeartBeat_AttesaInizioProvaRequest) As HeartBeat_AttesaInizioProvaResponse
         
@@ -46,27 +46,27 @@ Namespace EsameOnline.ServiceReference
         Function GetStatoCandidato(ByVal request As GetStatoCandidatoRequest) As GetStatoCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/SendFotoCandidato", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/SendFotoCandidato", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function SendFotoCandidato(ByVal request As SendFotoCandidatoRequest) As SendFotoCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/SendFotoExternalCandidato", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/SendFotoExternalCandidato", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function SendFotoExternalCandidato(ByVal request As SendFotoExternalCandidatoRequest) As SendFotoExternalCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/SendAudioCandidato", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/SendAudioCandidato", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function SendAudioCandidato(ByVal request As SendAudioCandidatoRequest) As SendAudioCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetRisposta", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetRisposta", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetRisposta(ByVal request As GetRispostaRequest) As GetRispostaResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.exam-provider.example/SendLogClient", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/SendLogClient", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function SendLogClient(ByVal request As SendLogClientRequest) As SendLogClientResponse
         
@@ -76,17 +76,17 @@ Namespace EsameOnline.ServiceReference
         Function SendLogClientCandidato(ByVal request As SendLogClientCandidatoRequest) As SendLogClientCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetElencoCandidati", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetElencoCandidati", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetElencoCandidati(ByVal request As GetElencoCandidatiRequest) As GetElencoCandidatiResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetFotoCandidato", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetFotoCandidato", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetFotoCandidato(ByVal request As GetFotoCandidatoRequest) As GetFotoCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetUltimaFotoCandidato", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetUltimaFotoCandidato", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetUltimaFotoCandidato(ByVal request As GetUltimaFotoCandidatoRequest) As GetUltimaFotoCandidatoResponse
         
@@ -106,7 +106,7 @@ Namespace EsameOnline.ServiceReference
         Function GetUltimaFotoTuttiCandidatiByteArray(ByVal request As GetUltimaFotoTuttiCandidatiByteArrayRequest) As GetUltimaFotoTuttiCandidatiByteArrayResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetElencoFotoCandidato", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetElencoFotoCandidato", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetElencoFotoCandidato(ByVal request As GetElencoFotoCandidatoRequest) As GetElencoFotoCandidatoResponse
         
@@ -116,12 +116,12 @@ Namespace EsameOnline.ServiceReference
         Function GetElencoFotoExtCandidato(ByVal request As GetElencoFotoExtCandidatoRequest) As GetElencoFotoExtCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetElencoAudioCandidato", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetElencoAudioCandidato", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetElencoAudioCandidato(ByVal request As GetElencoAudioCandidatoRequest) As GetElencoAudioCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetElencoLogCandidato", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetElencoLogCandidato", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetElencoLogCandidato(ByVal request As GetElencoLogCandidatoRequest) As GetElencoLogCandidatoResponse
         
@@ -201,12 +201,12 @@ Namespace EsameOnline.ServiceReference
         Function GetStatoTestConnessioneExt(ByVal request As GetStatoTestConnessioneExtRequest) As GetStatoTestConnessioneExtResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetPunteggioCandidati", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetPunteggioCandidati", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetPunteggioCandidati(ByVal request As GetPunteggioCandidatiRequest) As GetPunteggioCandidatiResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetCandidatoPunteggio", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetCandidatoPunteggio", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetCandidatoPunteggio(ByVal request As GetCandidatoPunteggioRequest) As GetCandidatoPunteggioResponse
         
@@ -276,7 +276,7 @@ Namespace EsameOnline.ServiceReference
         Function EsportaChatCandidato(ByVal request As EsportaChatCandidatoRequest) As EsportaChatCandidatoResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetNumeroDataSessione", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetNumeroDataSessione", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetNumeroDataSessione(ByVal request As GetNumeroDataSessioneRequest) As GetNumeroDataSessioneResponse
         
@@ -286,12 +286,12 @@ Namespace EsameOnline.ServiceReference
         Function GetTipiEsame(ByVal request As GetTipiEsameRequest) As GetTipiEsameResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.examservice.example/GetValoreImpostazione", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/GetValoreImpostazione", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetValoreImpostazione(ByVal request As GetValoreImpostazioneRequest) As GetValoreImpostazioneResponse
         
         '''<remarks/>
-        <System.ServiceModel.OperationContractAttribute(Action:="http://www.exam-provider.example/SetValoreImpostazione", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="http://www.ixnotro.it/SetValoreImpostazione", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function SetValoreImpostazione(ByVal request As SetValoreImpostazioneRequest) As SetValoreImpostazioneResponse
         

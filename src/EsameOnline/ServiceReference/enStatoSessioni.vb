@@ -11,7 +11,7 @@ Namespace EsameOnline.ServiceReference
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.examservice.example/")>  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.ixnotro.it/")>  _
     Public Enum enStatoSessioni
         
         '''<remarks/>
